@@ -1,5 +1,3 @@
-Imports System.Globalization
-
 Module Program
     Sub Main(args As String())
         My.Resources.Culture = If(args.Length > 0, New CultureInfo(args(0)), CultureInfo.InvariantCulture)
